@@ -44,8 +44,8 @@ Public Class Login
         Try
             daUsuario.Fill(dtUsuario)
             If dtUsuario.Rows.Count > 0 Then
-                ' ShowDialog blocks until Form1 closes, so this form is hidden only afterwards.
-                Form1.ShowDialog()
+                ' ShowDialog blocks until Principal closes, so this form is hidden only afterwards.
+                Principal.ShowDialog()
                 Me.Hide()
             Else
                 MsgBox("Usuario ou senha incorretos", MsgBoxStyle.Critical, "Ralvoro")

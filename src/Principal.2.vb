@@ -101,11 +101,16 @@ Partial Public Class Principal
     End Sub
 
     ''' <summary>
-    ''' ShowDialog blocks the caller until the Aguarde form is closed.
+    ''' ShowDialog blocks the caller until the Aguarde form is closed; Form1_Load aborts this
+    ''' thread when the load ends, and the window is closed with it.
     ''' </summary>
     Private Sub Aguarde2()
         Dim a As New Aguarde
-        a.ShowDialog()
+        Try
+            a.ShowDialog()
+        Catch ex As System.Threading.ThreadAbortException
+            a.Fechar()
+        End Try
     End Sub
 
 End Class

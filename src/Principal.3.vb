@@ -170,8 +170,8 @@ Partial Public Class Principal
             gvDados.DataSource = dt.DefaultView
 
 
-            ' These names must match the Select list; grid column lookup by name ignores case, so
-            ' "Plataforma" finds [plataforma].
+            ' These names must match the Select list as written: under Mono the grid finds a column
+            ' by name with case, so "plataforma" finds [plataforma] and "Plataforma" would not.
             gvDados.Columns("Codgame").Width = 40
             gvDados.Columns("Codgame").HeaderText = "#"
 
@@ -180,9 +180,9 @@ Partial Public Class Principal
             gvDados.Columns("valor").DefaultCellStyle.Format = "N2"
             gvDados.Columns("TipoItem").Width = 75
 
-            gvDados.Columns("Plataforma").Width = 65
+            gvDados.Columns("plataforma").Width = 65
 
-            gvDados.Columns("Titulo").Width = 170
+            gvDados.Columns("titulo").Width = 170
             gvDados.Columns("CodUser").HeaderText = "#User"
             gvDados.Columns("CodUser").Width = 60
 

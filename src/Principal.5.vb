@@ -251,8 +251,8 @@ Partial Public Class Principal
 
             gvDados.Columns.Item("valor").DefaultCellStyle.Format = "N2"
             gvDados.Columns.Item("TipoItem").Width = 75
-            gvDados.Columns.Item("Plataforma").Width = 65
-            gvDados.Columns.Item("Titulo").Width = 150
+            gvDados.Columns.Item("plataforma").Width = 65
+            gvDados.Columns.Item("titulo").Width = 150
 
             gvDados.Columns.Item("CodUser").HeaderText = "#User"
             gvDados.Columns.Item("CodUser").Width = 60
@@ -334,7 +334,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
-        Export.ShowDialog()
+        SaveFileDialog2.ShowDialog()
     End Sub
 
     Private Sub SaveFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
@@ -538,7 +538,7 @@ Partial Public Class Principal
     End Sub
 
     Private Sub ExportaçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportaçãoToolStripMenuItem.Click
-        Export.ShowDialog()
+        SaveFileDialog2.ShowDialog()
     End Sub
 
     ''' <summary>

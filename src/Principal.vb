@@ -84,7 +84,7 @@ Partial Public Class Principal
     Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tsMensagem2 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents LinkProjectNet As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkZenbeNix As System.Windows.Forms.LinkLabel
     Friend WithEvents Label31 As System.Windows.Forms.Label
     Friend WithEvents adLink1 As System.Windows.Forms.LinkLabel
     Friend WithEvents AdImage1 As System.Windows.Forms.PictureBox

@@ -22,8 +22,8 @@ Public Class frmFoto
 
     Private Sub btnSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalvar.Click
         ' Spaces in the title become hyphens in the suggested name, for example "Super Jogo" gives
-        ' "Super-Jogo.jpg"; the title is read from Form1.
-        SaveFileDialog1.FileName = Form1.Titulo.Text.Replace(" ", "-") & ".jpg"
+        ' "Super-Jogo.jpg"; the title is read from Principal.
+        SaveFileDialog1.FileName = Principal.Titulo.Text.Replace(" ", "-") & ".jpg"
         SaveFileDialog1.ShowDialog()
     End Sub
 

@@ -163,6 +163,48 @@ Namespace wsWelletix
         End Sub
         
         '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/VerificaSBMSGG", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function VerificaSBMSGG(ByVal Senha As Object) As String
+            Dim results() As Object = Me.Invoke("VerificaSBMSGG", New Object() {Senha})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/VerificaSBMSGP", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function VerificaSBMSGP(ByVal Senha As Object) As String
+            Dim results() As Object = Me.Invoke("VerificaSBMSGP", New Object() {Senha})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CarregaAd", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function CarregaAd(ByVal Senha As Object) As System.Data.DataTable
+            Dim results() As Object = Me.Invoke("CarregaAd", New Object() {Senha})
+            Return CType(results(0),System.Data.DataTable)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GravarMembro", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GravarMembro(ByVal idServer As Object, ByVal Nome As Object, ByVal Email As Object, ByVal Mensagem As Object, ByVal Referencia As Object, ByVal idApp As Object, ByVal Atualizacao As Object, ByVal Senha As Object, ByVal Reservado1 As Object, ByVal Reservado2 As Object, ByVal Reservado3 As Object, ByVal Versao As Object, ByVal Reservado4 As Object) As Integer
+            Dim results() As Object = Me.Invoke("GravarMembro", New Object() {idServer, Nome, Email, Mensagem, Referencia, idApp, Atualizacao, Senha, Reservado1, Reservado2, Reservado3, Versao, Reservado4})
+            Return CType(results(0),Integer)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/AtualizarItens", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function AtualizarItens(ByVal idUser As Object, ByVal QtdItens As Object, ByVal Senha As Object) As Integer
+            Dim results() As Object = Me.Invoke("AtualizarItens", New Object() {idUser, QtdItens, Senha})
+            Return CType(results(0),Integer)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/LogOut", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function LogOut(ByVal idLogin As Object, ByVal Senha As Object) As Integer
+            Dim results() As Object = Me.Invoke("LogOut", New Object() {idLogin, Senha})
+            Return CType(results(0),Integer)
+        End Function
+        
+        '''<remarks/>
         Public Shadows Sub CancelAsync(ByVal userState As Object)
             ' userState picks which pending call to cancel.
             MyBase.CancelAsync(userState)
