@@ -528,8 +528,8 @@ Partial Public Class Principal
 
         End Try
 
-
-        Application.Exit()
+        ' A closing that Application.Exit raised needs no second Exit (Mono would raise it again).
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
 
