@@ -434,7 +434,7 @@ Public Class Import
             Case "5"
                 sRetorno = "Cabos"
             Case "6"
-                sRetorno = "Cart�es de memoria"
+                sRetorno = "Cartões de memoria"
             Case "7"
                 sRetorno = "Consoles"
             Case "8"

@@ -131,8 +131,8 @@ Namespace Global.System.Data.OleDb
                 Dim parametro As New SqliteParameter With {.Value = Parameters(indice).Value}
                 If Parameters(indice).TemTipo Then parametro.DbType = If(Parameters(indice).OleDbType = OleDbType.Binary, DbType.Binary, DbType.Double)
                 If tipos IsNot Nothing AndAlso TypeOf parametro.Value Is String AndAlso Regex.IsMatch(tipos(indice), "money|currency|double|numeric|decimal|int", RegexOptions.IgnoreCase) Then
-                    Dim numero As Decimal
-                    If Decimal.TryParse(CStr(parametro.Value), NumberStyles.Number, CultureInfo.CurrentCulture, numero) Then parametro.Value = numero
+                    Dim numero As Double
+                    If Double.TryParse(CStr(parametro.Value), NumberStyles.Number, CultureInfo.CurrentCulture, numero) Then parametro = New SqliteParameter(DbType.Double) With {.Value = numero}
                 End If
                 comando.Parameters.Add(parametro)
             Next
