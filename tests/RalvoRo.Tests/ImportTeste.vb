@@ -96,7 +96,7 @@ Public Class ImportTeste
     End Function
 
     Private Shared Function Tge(ParamArray registros As String()) As String
-        Dim arquivo As String = Path.Combine(Path.GetTempPath(), "ralvoro-teste.tge")
+        Dim arquivo As String = Path.Combine(Pasta, "ralvoro-teste.tge")
         File.WriteAllText(arquivo, String.Join(";", registros))
         Return arquivo
     End Function

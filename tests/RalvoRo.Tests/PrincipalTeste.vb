@@ -215,8 +215,7 @@ Public Class PrincipalTeste
         Clica(janela, "btnZoom")
         Assert.Equal({"Foto de Meu Jogo"}, Caixas.Janelas)
 
-        Dim destino As String = Path.Combine(Path.GetTempPath(), "ralvoro-foto.jpg")
-        File.Delete(destino)
+        Dim destino As String = Path.Combine(Pasta, "ralvoro-foto.jpg")
         Caixas.Arquivo(destino)
         Clica(janela, "btnSave")
         Using salva As Image = Image.FromFile(destino)
@@ -233,9 +232,7 @@ Public Class PrincipalTeste
         Item("Jogos", "NES", "Zelda", 20, 15)
         Dim janela As Principal = AbrePrincipal()
         Membro(Of ComboBox)(janela, "PlataformaFiltro").SelectedItem = "NES"
-        Dim destino As String = Path.Combine(Path.GetTempPath(), "ralvoro-export.xml")
-        File.Delete(destino)
-        File.Delete(destino & ".2")
+        Dim destino As String = Path.Combine(Pasta, "ralvoro-export.xml")
         Caixas.Arquivo(destino)
         Clica(janela, "btnExport")
 
