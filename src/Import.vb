@@ -42,6 +42,8 @@ Public Class Import
     End Sub
 
     Private Sub btnFechar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFechar.Click
+        ' Closed before it is disposed: under Mono a dialog only disposed keeps its caller waiting.
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -18,6 +18,18 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.RalvoRo.Login
+            AddHandler Me.MainForm.Disposed, AddressOf MainFormDisposed
+        End Sub
+
+        ''' <summary>
+        ''' Principal's closing calls Application.Exit inside its dialog. Under Mono that Exit
+        ''' disposes this form, then posts its quit message to it, and the message is lost: the
+        ''' exit is repeated once the dialog's loop is over, with no main form to lose it.
+        ''' </summary>
+        Private Sub MainFormDisposed(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+            Me.ApplicationContext.MainForm = Nothing
+            Dim relogio As New Global.System.Windows.Forms.Timer With {.Interval = 1, .Enabled = True}
+            AddHandler relogio.Tick, Sub() Global.System.Windows.Forms.Application.Exit()
         End Sub
     End Class
 End Namespace

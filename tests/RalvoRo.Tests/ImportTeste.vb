@@ -70,6 +70,21 @@ Public Class ImportTeste
     End Sub
 
     <Fact>
+    Public Sub SairDevolveAJanelaPrincipal()
+        Dim janela As Principal = AbrePrincipal()
+        Caixas.AoAbrir = Function(aberta)
+                             If Not TypeOf aberta Is Import OrElse Caixas.Janelas.Count > 0 Then Return False
+                             Caixas.Janelas.Add(aberta.Text)
+                             aberta.BeginInvoke(New MethodInvoker(AddressOf Membro(Of Button)(aberta, "btnFechar").PerformClick))
+                             Return False
+                         End Function
+        Clica(janela, "btnImportar")
+
+        Assert.Single(Caixas.Janelas)
+        Assert.False(Application.OpenForms.OfType(Of Import)().Any())
+    End Sub
+
+    <Fact>
     Public Sub FotosVemNasMedidasDaResolucao()
         Dim principal As New Principal
         Dim importacao As New Import
