@@ -224,6 +224,29 @@ Public Class PrincipalTeste
 
         Clica(janela, "btnLimparFoto")
         Assert.Equal(placeholder, foto.Image.Size)
+
+        Dim arquivo As String = Path.Combine(Pasta, "capa.png")
+        Using capa As New Bitmap(120, 90)
+            capa.Save(arquivo, Imaging.ImageFormat.Png)
+        End Using
+        Caixas.Arquivo(arquivo)
+        Clica(janela, "btnFoto")
+        Assert.Equal(New Size(120, 90), foto.Image.Size)
+    End Sub
+
+    <Fact>
+    Public Sub FotoAmpliadaSalvaJpegEFechaComEscape()
+        Dim ampliada As frmFoto = Abre(New frmFoto)
+        Membro(Of PictureBox)(ampliada, "iFoto").Image = New Bitmap(64, 48)
+        Dim destino As String = Path.Combine(Pasta, "ampliada.jpg")
+        Caixas.Arquivo(destino)
+        Clica(ampliada, "btnSalvar")
+        Using salva As Image = Image.FromFile(destino)
+            Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, salva.RawFormat.Guid)
+        End Using
+
+        Chama(ampliada, "frmFoto_KeyDown", ampliada, New KeyEventArgs(Keys.Escape))
+        Assert.False(ampliada.Visible)
     End Sub
 
     <Fact>
