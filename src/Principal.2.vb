@@ -102,13 +102,14 @@ Partial Public Class Principal
 
     ''' <summary>
     ''' ShowDialog blocks the caller until the Aguarde form is closed; Form1_Load aborts this
-    ''' thread when the load ends, and the window is closed with it.
+    ''' thread when the load ends, and the window is closed with it. Under Mono ShowDialog also
+    ''' disables the main window from this thread, which can fail while that window paints.
     ''' </summary>
     Private Sub Aguarde2()
         Dim a As New Aguarde
         Try
             a.ShowDialog()
-        Catch ex As System.Threading.ThreadAbortException
+        Catch ex As Exception
             a.Fechar()
         End Try
     End Sub

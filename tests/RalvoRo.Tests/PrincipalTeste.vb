@@ -221,11 +221,14 @@ Public Class PrincipalTeste
         Using salva As Image = Image.FromFile(destino)
             Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, salva.RawFormat.Guid)
         End Using
+        ' Mono's file dialog reads the pictures of the folder it opens in on a thread of its own,
+        ' which libgdiplus doesn't bear: none is left where the next dialog opens.
+        File.Delete(destino)
 
         Clica(janela, "btnLimparFoto")
         Assert.Equal(placeholder, foto.Image.Size)
 
-        Dim arquivo As String = Path.Combine(Pasta, "capa.png")
+        Dim arquivo As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Pasta, "capa")).FullName, "capa.png")
         Using capa As New Bitmap(120, 90)
             capa.Save(arquivo, Imaging.ImageFormat.Png)
         End Using
