@@ -213,12 +213,7 @@ Public Class JanelasTeste
         Clica(janela, "btnZoom")
         Assert.Equal({"Foto de Mario Kart"}, Caixas.Janelas)
 
-        Dim destino As String = Path.Combine(Pasta, "Mario-Kart.jpg")
-        Caixas.Arquivo(destino)
-        Clica(janela, "btnSave")
-        Using salva As Image = Image.FromFile(destino)
-            Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, salva.RawFormat.Guid)
-        End Using
+        SalvaJpeg(janela, "btnSave", Path.Combine(Pasta, "Mario-Kart.jpg"))
     End Sub
 
     <Fact>

@@ -216,11 +216,7 @@ Public Class PrincipalTeste
         Assert.Equal({"Foto de Meu Jogo"}, Caixas.Janelas)
 
         Dim destino As String = Path.Combine(Pasta, "ralvoro-foto.jpg")
-        Caixas.Arquivo(destino)
-        Clica(janela, "btnSave")
-        Using salva As Image = Image.FromFile(destino)
-            Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, salva.RawFormat.Guid)
-        End Using
+        SalvaJpeg(janela, "btnSave", destino)
         ' Mono's file dialog reads the pictures of the folder it opens in on a thread of its own,
         ' which libgdiplus doesn't bear: none is left where the next dialog opens.
         File.Delete(destino)
@@ -241,12 +237,7 @@ Public Class PrincipalTeste
     Public Sub FotoAmpliadaSalvaJpegEFechaComEscape()
         Dim ampliada As frmFoto = Abre(New frmFoto)
         Membro(Of PictureBox)(ampliada, "iFoto").Image = New Bitmap(64, 48)
-        Dim destino As String = Path.Combine(Pasta, "ampliada.jpg")
-        Caixas.Arquivo(destino)
-        Clica(ampliada, "btnSalvar")
-        Using salva As Image = Image.FromFile(destino)
-            Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, salva.RawFormat.Guid)
-        End Using
+        SalvaJpeg(ampliada, "btnSalvar", Path.Combine(Pasta, "ampliada.jpg"))
 
         Chama(ampliada, "frmFoto_KeyDown", ampliada, New KeyEventArgs(Keys.Escape))
         Assert.False(ampliada.Visible)
