@@ -144,7 +144,7 @@ Partial Class RelatorioDeWelletix
         '
         Me.FiltroRelatorioItem.AutoCompleteCustomSource.AddRange(New String() {"-- Todos -- ", "Consoles", "Fontes", "Cabos", "Jogos", "Cartão de Memoria", "Rumble Packs", "Outros Acessorios", "Adaptdadores", "Tvs", "Arcades", "Action Figures"})
         Me.FiltroRelatorioItem.FormattingEnabled = True
-        Me.FiltroRelatorioItem.Items.AddRange(New Object() {"-- Todos --", "Consoles", "Fontes", "Cabos", "Jogos", "Cartão de Memoria", "Rumble Packs", "Outros Acessorios", "Adaptdadores", "Tvs", "Arcades", "Action Figures", "Revistas", "Posters", "Panfletos", "Amiibo"})
+        Me.FiltroRelatorioItem.Items.AddRange(New Object() {"-- Todos --", "Action Figures", "Adaptadores", "Amiibo", "Arcades", "Cabos", "Cartões de memoria", "Consoles", "Controles", "Fontes", "Jogos", "Outros Acessorios", "Panfletos", "Posters", "Revistas", "Rumble pack", "Tvs"})
         Me.FiltroRelatorioItem.Location = New System.Drawing.Point(74, 23)
         Me.FiltroRelatorioItem.Name = "FiltroRelatorioItem"
         Me.FiltroRelatorioItem.Size = New System.Drawing.Size(233, 21)

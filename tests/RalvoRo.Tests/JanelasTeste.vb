@@ -116,12 +116,13 @@ Public Class JanelasTeste
         Item("Jogos", "SNES", "B", 1, 1)
         Item("Consoles", "SNES", "C", 1, 1)
         Item("Jogos", "NES", "D", 1, 1)
+        Item("Cartões de memoria", "NES", "E", 1, 1)
         Dim janela As RelatorioDeWelletix = Abre(New RelatorioDeWelletix)
         Dim linhas = Function(grade As String) String.Join(";", Membro(Of DataGridView)(janela, grade).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))))
 
-        Assert.Equal("NES,1;SNES,3", linhas("gvrelatorio"))
-        Assert.Equal("NES,Jogos,1;SNES,Consoles,1;SNES,Jogos,2", linhas("gvWelletix"))
-        Assert.Equal("4", Membro(Of Label)(janela, "total").Text)
+        Assert.Equal("NES,2;SNES,3", linhas("gvrelatorio"))
+        Assert.Equal("NES,Cartões de memoria,1;NES,Jogos,1;SNES,Consoles,1;SNES,Jogos,2", linhas("gvWelletix"))
+        Assert.Equal("5", Membro(Of Label)(janela, "total").Text)
 
         Membro(Of ComboBox)(janela, "FiltroRelatorio").SelectedItem = "SNES"
         Clica(janela, "btnFiltrorelatorio")
@@ -132,6 +133,14 @@ Public Class JanelasTeste
         Clica(janela, "btnFiltrorelatorio")
         Assert.Equal("SNES,Jogos,2", linhas("gvWelletix"))
         Assert.Equal("2", Membro(Of Label)(janela, "total").Text)
+
+        ' The type names the item form saves are the report's filter values.
+        Membro(Of ComboBox)(janela, "FiltroRelatorio").SelectedItem = "-- Todos --"
+        Membro(Of ComboBox)(janela, "FiltroRelatorioItem").SelectedItem = "Cartões de memoria"
+        Clica(janela, "btnFiltrorelatorio")
+        Assert.Equal("NES,1", linhas("gvrelatorio"))
+        Assert.Equal("NES,Cartões de memoria,1", linhas("gvWelletix"))
+        Assert.Equal("1", Membro(Of Label)(janela, "total").Text)
         Assert.Empty(Caixas.Textos)
     End Sub
 
