@@ -21,8 +21,8 @@ Public Class AutoUpdate
         Dim DownloadURL As String
 
         AppName = System.Reflection.Assembly.GetEntryAssembly().GetName().Name
-        UpdateURL = "http://www.updates.example/ralvoro/RalvoRo.exe"
-        DownloadURL = UpdateURL
+        UpdateURL = "https://www.updates.example/ralvoro/versao.txt"
+        DownloadURL = "https://www.updates.example/ralvoro/RalvoRo.exe"
 
         'Get any Command Line Arguments, so that we may send it back to the updated version of the program upon completion
         CommandLine = Replace(Command, delimiter, "")
@@ -40,15 +40,15 @@ Public Class AutoUpdate
         Dim UpdateDownloaded As Boolean = False
         Try
             Dim client As WebClient = New WebClient()
-            Dim reader As StreamReader = New StreamReader(client.OpenRead(DownloadURL))
+            Dim reader As StreamReader = New StreamReader(client.OpenRead(UpdateURL))
             Dim updateinfo As String = reader.ReadToEnd()
             reader.Close()
 
             If updateinfo <> "" Then
                 Dim pieces As String() = Split(updateinfo, "|")
-                If pieces(0) > Application.ProductVersion Then
+                If New Version(pieces(0)) > New Version(Application.ProductVersion) Then
                     Dim UpdateArgs As String = (Application.ExecutablePath + "|" + DownloadURL + "|" + pieces(1) + "|" + delimiter + "|" + Command())
-                    client.DownloadFile(UpdateURL, Application.StartupPath + "\Ralvoro.exe")
+                    client.DownloadFile(DownloadURL, Application.StartupPath + "\Ralvoro.exe")
                     Process.Start(Application.StartupPath + "\Ralvoro.exe", UpdateArgs)
                     UpdateDownloaded = True
                 End If

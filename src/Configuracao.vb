@@ -169,25 +169,27 @@ Public Class Configuracao
         MyCommand.Parameters.AddWithValue("@NomeWelletix", NomeWelletix.Text.Replace("'", "´"))
         MyCommand.Parameters.AddWithValue("@Login", Login)
         MyCommand.Parameters.AddWithValue("@Senha", Senha)
-        MyCommand.Parameters.AddWithValue("@Moeda", Moeda.SelectedItem.replace("'", "´"))
-        MyCommand.Parameters.AddWithValue("@Idioma", Idioma.SelectedItem.replace("'", "´"))
+        MyCommand.Parameters.AddWithValue("@Moeda", Moeda.Text.Replace("'", "´"))
+        MyCommand.Parameters.AddWithValue("@Idioma", Idioma.Text.Replace("'", "´"))
         MyCommand.Parameters.AddWithValue("@IdApp", idApp.Text)
         MyCommand.Parameters.AddWithValue("@idServer", idServer.Text)
         MyCommand.Parameters.AddWithValue("@Atualizacao", Atualiza)
         MyCommand.Parameters.AddWithValue("@Nome", Nome.Text.Replace("'", "´"))
         MyCommand.Parameters.AddWithValue("@Email", Email.Text.Replace("'", "´"))
         MyCommand.Parameters.AddWithValue("@Mensagem", Mensagem.Text.Replace("'", "´"))
-        ' An insert stores the typed combo text. An update stores only the selected list item.
+        ' Insert and update both store the combo's text, typed or chosen from the list.
         If Acao.Text = "I" Then
             MyCommand.Parameters.AddWithValue("@Referencia", Referencia.Text.Replace("'", "´"))
         Else
-            MyCommand.Parameters.AddWithValue("@Referencia", Referencia.SelectedItem.replace("'", "´"))
+            MyCommand.Parameters.AddWithValue("@Referencia", Referencia.Text.Replace("'", "´"))
         End If
         Dim intCount As Integer = 0
 
         Try
             intCount = MyCommand.ExecuteNonQuery
             If intCount > 0 Then
+                ' The row now exists, so a further save in this session updates it.
+                Acao.Text = "U"
                 MsgBox("Atualizado com sucesso! Para ver as atualizações por favor fecher o RalvoRo e abra novamente!", MsgBoxStyle.Information, "RalvoRo")
             Else
                 MsgBox("Não Atualizado, verifique  ", MsgBoxStyle.Critical, "Ralvoro")
@@ -256,7 +258,7 @@ Public Class Configuracao
             ' one, offers the download.
             If Application.ProductVersion <> tmpVersao Then
                 If MsgBox("Voce não está com a ultima versão do RalvoRo, Deseja atualizar para a ultima versão?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "RalvoRo") = MsgBoxResult.Yes Then
-                    System.Diagnostics.Process.Start("http://www.zenbenix.com.br/ralvoro/atualizacao.zip")
+                    System.Diagnostics.Process.Start("https://www.zenbenix.com.br/ralvoro/atualizacao.zip")
                     MsgBox("Apos o download concluir, feche o programa, extraia os arquivos e siga as intruções do arquivo LeiaMe.txt", MsgBoxStyle.Information, "RalvoRo")
 
                 End If

@@ -58,6 +58,7 @@ Public Class Import
         Dim ReturnedThumbnail As Byte() = Nothing
         Dim StartingImageStream As New MemoryStream()
         StartingImageStream.Write(PassedImage, 0, PassedImage.Length)
+        StartingImageStream.Position = 0
         Dim StartingImage As New Bitmap(StartingImageStream)
         Dim RequiredHeight As Integer
         Dim RequiredWidth As Integer
@@ -88,6 +89,7 @@ Public Class Import
         Dim destImage As New Bitmap(width, height)
         Dim graphics As Graphics = Graphics.FromImage(destImage)
         graphics.DrawImage(image, destRect, 0, 0, image.Width, image.Height, GraphicsUnit.Pixel)
+        graphics.Dispose()
 
         Return destImage
     End Function
@@ -140,6 +142,7 @@ Public Class Import
                             grPhoto.FillRectangle(bgBrush, 0, 0, newheigth, newwight)
                         End Using
 
+                        ms.Position = 0
                         Using thumb As Image = System.Drawing.Image.FromStream(ms)
 
                             Dim x As Decimal = Decimal.Divide(newheigth, newwight)
@@ -172,7 +175,7 @@ Public Class Import
 
                             Dim result As New IO.MemoryStream
                             Bmp.Save(result, System.Drawing.Imaging.ImageFormat.Jpeg)
-                            Return result.GetBuffer()
+                            Return result.ToArray()
 
                         End Using
 
@@ -220,7 +223,9 @@ Public Class Import
                                 ' becomes "23456".
                                 chkListaExport.Items.Insert(i, Microsoft.VisualBasic.Right("000000" & valDados(0).Replace("#TG@", ""), 5) + " | " + valDados(1))
                             Catch ex As Exception
-
+                                ' A record cut short before the last keeps its place as its own
+                                ' text, so item i still stands for record i in btnGravar_Click.
+                                If i < result.Length - 1 Then chkListaExport.Items.Insert(i, result(i))
                             End Try
                             Total.Text = i
                             ' Lets the form repaint while a long file is being listed.
@@ -269,7 +274,7 @@ Public Class Import
         If File.Exists(NomArquivo.Text) Then
             Dim ObjFile As New StreamReader(NomArquivo.Text)
             Dim txtConteudoStr As String = ObjFile.ReadToEnd
-
+            ObjFile.Close()
 
             Dim result() As String = txtConteudoStr.Split(";")
 
@@ -395,6 +400,7 @@ Public Class Import
             MsgBox("Arquivo invalido ou nao encontrado", vbCritical)
 
         End If
+        objConn.Close()
 
     End Sub
 

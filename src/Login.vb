@@ -81,7 +81,7 @@ Public Class Login
         ' offers the update.
         If Application.ProductVersion <> UltimaVersao Then
             If MsgBox("Voce não está com a ultima versão do RalvoRo, Deseja atualizar para a ultima versão?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "RalvoRo") = MsgBoxResult.Yes Then
-                Process.Start("http://www.zenbenix.com.br/ralvoro/atualizacao.zip")
+                Process.Start("https://www.zenbenix.com.br/ralvoro/atualizacao.zip")
                 MsgBox("Apos o download concluir, feche o programa, extraia os arquivos e siga as intruções do LeiaMe.txt", MsgBoxStyle.Information, "RalvoRo")
             End If
         End If

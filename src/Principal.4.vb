@@ -56,6 +56,7 @@ Partial Public Class Principal
                             g.FillRectangle(fillBrush, 0, 0, widthDest, heightDest)
                         End Using
 
+                        inStream.Position = 0
                         Using thumb As Image = Image.FromStream(inStream)
 
                             ' widthRatio holds the aspect of the box and heightRatio the aspect of
@@ -93,7 +94,7 @@ Partial Public Class Principal
 
                             Dim outStream As New MemoryStream
                             bm.Save(outStream, Imaging.ImageFormat.Jpeg)
-                            Return outStream.GetBuffer()
+                            Return outStream.ToArray()
                         End Using
                     End Using
                 End Using
@@ -251,6 +252,7 @@ Partial Public Class Principal
         Catch ex As Exception
 
         End Try
+        ws.Dispose()
 
         ' Each call adds another handler, so this method must run only once per form. Otherwise
         ' one click would open the address several times.
@@ -414,11 +416,11 @@ Partial Public Class Principal
                 ' The stored decimal point is shown as a comma.
                 Me.valor.Text = NullToEmpty(Tabelas.Rows(0).Item("valor")).Replace(".", ",")
                 Me.ValorPago.Text = NullToEmpty(Tabelas.Rows(0).Item("ValorPago")).Replace(".", ",")
-                ' An amount that CInt turns into 0 is shown as an empty box rather than "0".
-                If CInt(NullToZero(valor.Text)) = 0 Then
+                ' An amount of 0 is shown as an empty box rather than "0".
+                If CDbl(NullToZero(valor.Text)) = 0 Then
                     Me.valor.Text = ""
                 End If
-                If CInt(NullToZero(ValorPago.Text)) = 0 Then
+                If CDbl(NullToZero(ValorPago.Text)) = 0 Then
                     Me.ValorPago.Text = ""
                 End If
 
@@ -605,6 +607,7 @@ Partial Public Class Principal
                     For Each s In Fotos
                         inStream.WriteByte(s)
                     Next
+                    inStream.Position = 0
                     ' inStream is not disposed here, for the same reason as in CarregaAd: the
                     ' Image needs its stream.
                     Me.Foto.Image = Image.FromStream(inStream)

@@ -285,8 +285,8 @@ Partial Public Class Principal
     Private Sub btnFoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFoto.Click
 
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Image.FromFile keeps the file open for as long as the image lives.
-            Foto.Image = Image.FromFile(OpenFileDialog1.FileName)
+            ' The picture is read from a copy of the file's bytes, so the file is not kept open.
+            Foto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(OpenFileDialog1.FileName)))
         End If
 
 
@@ -387,6 +387,7 @@ Partial Public Class Principal
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
+            Exit Sub
         Finally
             Conexap.Close()
             da.Dispose()

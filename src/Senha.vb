@@ -23,8 +23,6 @@ Public Class Senha
         Dim da As OleDb.OleDbDataAdapter
         Dim retorno As Integer
 
-        cnn.Open()
-
         cmd = New OleDbCommand("update Usuario set [Senha] = ? where [login] = 'Adm' ", cnn)
         cmd.Parameters.AddWithValue("@Senha", txtSenha.Text)
         dt = New DataTable
@@ -32,7 +30,7 @@ Public Class Senha
 
         retorno = 0
         Try
-
+            cnn.Open()
             retorno = cmd.ExecuteNonQuery
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")

@@ -79,14 +79,14 @@ Public Class WelletixExplorer
             For iCont = 0 To DT.Rows.Count - 1
                 Dim nodeFilho As New TreeNode()
                 Try
-                    nodeFilho.Text = DT.Rows(iCont)("Plataforma")
+                    nodeFilho.Text = NullToEmpty(DT.Rows(iCont)("Plataforma"))
                     nodeFilho.ImageIndex = 2
                     nodeFilho.SelectedImageIndex = 1
                     TreeView.Nodes(0).Nodes.Add(nodeFilho)
 
                     ' Runs nested queries for each platform, each opening its own connection while
                     ' this one is still open.
-                    CarregaTipoItem(DT.Rows(iCont)("Plataforma"), iCont)
+                    CarregaTipoItem(NullToEmpty(DT.Rows(iCont)("Plataforma")), iCont)
 
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "ralvoro")
@@ -125,14 +125,14 @@ Public Class WelletixExplorer
             For iCont = 0 To DT.Rows.Count - 1
                 Dim nodeFilho As New TreeNode()
                 Try
-                    nodeFilho.Text = DT.Rows(iCont)("TipoItem")
+                    nodeFilho.Text = NullToEmpty(DT.Rows(iCont)("TipoItem"))
                     nodeFilho.ImageIndex = 2
                     nodeFilho.SelectedImageIndex = 1
                     ' The path relies on Indice being the position of the platform node just added
                     ' under the root.
                     TreeView.Nodes(0).Nodes(Indice).Nodes.Add(nodeFilho)
 
-                    CarregaItem(Plataforma, DT.Rows(iCont)("TipoItem"), Indice, iCont)
+                    CarregaItem(Plataforma, NullToEmpty(DT.Rows(iCont)("TipoItem")), Indice, iCont)
 
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "ralvoro")
@@ -414,7 +414,9 @@ Public Class WelletixExplorer
                     For Each B In Foto
                         stream.WriteByte(B)
                     Next
-                    Me.Foto.Image = Image.FromStream(stream)
+                    stream.Position = 0
+                    ' A copy, so the picture does not depend on the stream disposed below.
+                    Me.Foto.Image = New Bitmap(Image.FromStream(stream))
                     ' Zoom and save are enabled only when the record has a photo; otherwise the
                     ' placeholder from ImageList1 is shown.
                     btnZoom.Enabled = True

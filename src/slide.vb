@@ -73,7 +73,7 @@ Public Class Slide
                 ' Laço de repetição para preencher porgressivamente
                 Dim Filho As New TreeNode
                 Try
-                    Filho.Text = dt1.Rows(i)("Plataforma")
+                    Filho.Text = NullToEmpty(dt1.Rows(i)("Plataforma"))
                     Filho.ImageIndex = 2
                     Filho.SelectedImageIndex = 1
                     ' CarregaTipoItem finds this platform node by position i under the root, so
@@ -82,7 +82,7 @@ Public Class Slide
 
                     ' If a row fails before the Add, the error is shown and the loop continues
                     ' with the next row.
-                    CarregaTipoItem(dt1.Rows(i)("Plataforma"), i)
+                    CarregaTipoItem(NullToEmpty(dt1.Rows(i)("Plataforma")), i)
                 Catch ex As Exception
                     MsgBox(ex.Message, vbCritical, "ralvoro")
                 Finally
@@ -118,14 +118,14 @@ Public Class Slide
                 ' Laço de repetição para preencher porgressivamente
                 Dim Filho As New TreeNode
                 Try
-                    Filho.Text = dt1.Rows(i)("TipoItem")
+                    Filho.Text = NullToEmpty(dt1.Rows(i)("TipoItem"))
                     Filho.ImageIndex = 2
                     Filho.SelectedImageIndex = 1
                     ' The type node must sit at position i under platform Indice, because
                     ' CarregaItem finds it by the pair (Indice, i).
                     TreeView.Nodes(0).Nodes(Indice).Nodes.Add(Filho)
 
-                    CarregaItem(Plataforma, dt1.Rows(i)("TipoItem"), Indice, i)
+                    CarregaItem(Plataforma, NullToEmpty(dt1.Rows(i)("TipoItem")), Indice, i)
                 Catch ex As Exception
                     MsgBox(ex.Message, vbCritical, "ralvoro")
                 Finally
@@ -271,7 +271,7 @@ Public Class Slide
                 Local.Text = NullToEmpty(dt.Rows(0)("Local")) & IIf(NullToEmpty(dt.Rows(0)("Local2")) <> "", " / " & NullToEmpty(dt.Rows(0)("Local2")), "") & IIf(NullToEmpty(dt.Rows(0)("Local3")) <> "", " / " & NullToEmpty(dt.Rows(0)("Local3")), "")
                 ' Dots become commas before formatting to two decimals. Under a culture that uses
                 ' a comma for decimals, "12.5" becomes "12,5" and is shown as "12,50".
-                valor.Text = FormatNumber(NullToZero(dt.Rows(0)("valor")).Replace(".", ","), 2)
+                valor.Text = FormatNumber(NullToZero(NullToEmpty(dt.Rows(0)("valor"))).Replace(".", ","), 2)
                 ' Only the exact text "1" counts as "Sim". Null, 0 or any other value shows "Não".
                 If NullToEmpty(dt.Rows(0)("Caixa")) = "1" Then
                     Caixa.Text = "Sim"
@@ -300,7 +300,9 @@ Public Class Slide
                     For Each bt As Byte In buf
                         oStream.WriteByte(bt)
                     Next
-                    Foto.Image = System.Drawing.Image.FromStream(oStream)
+                    oStream.Position = 0
+                    ' A copy, so the picture does not depend on the stream disposed below.
+                    Foto.Image = New Bitmap(System.Drawing.Image.FromStream(oStream))
 
                     btnZoom.Enabled = True
                     btnSave.Enabled = True
@@ -364,7 +366,8 @@ Public Class Slide
             Parametros.Add(TipoItemFiltro.SelectedItem)
         End If
 
-        SQL &= " order by Codgame  "
+        ' The highest code below the current one comes first.
+        SQL &= " order by Codgame desc "
 
         Dim bdcmd1 As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
         For Each Parametro As Object In Parametros
@@ -551,9 +554,8 @@ Public Class Slide
         ' Mario 64" becomes "Super-Mario-64.jpg".
         SaveFileDialog1.FileName = Titulo.Text.Replace(" ", "-") & ".jpg"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            ' The picture is saved from a new Bitmap copy because the stream Foto.Image was read
-            ' from has already been disposed in PesquisaRegistro. The file is always written as
-            ' JPEG, whatever format was stored.
+            ' The picture is saved from a new Bitmap copy. The file is always written as JPEG,
+            ' whatever format was stored.
             Using Copia As New Bitmap(Foto.Image)
                 Copia.Save(SaveFileDialog1.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
             End Using

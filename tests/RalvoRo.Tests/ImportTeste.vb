@@ -28,23 +28,27 @@ Public Class ImportTeste
         Dim arquivo As String = Tge(Registro("1", "Mario World", "10", "52", Foto(600, 300), "12.50"),
                                     Registro("2", "Memory Card", "6", "41", "", "3"),
                                     "#TG@3þQuebrado",
+                                    "#TG@9",
                                     Registro("4", "Pulado", "10", "33", "", "1"))
         Dim janela As Import = Abre(New Import)
         Caixas.Arquivo(arquivo)
         Clica(janela, "btnImportar")
         Dim lista As CheckedListBox = Membro(Of CheckedListBox)(janela, "chkListaExport")
-        Assert.Equal({"00001 | Mario World", "00002 | Memory Card", "00003 | Quebrado", "00004 | Pulado"}, lista.Items.Cast(Of String)())
-        Assert.Equal(4, lista.CheckedItems.Count)
+        Assert.Equal({"00001 | Mario World", "00002 | Memory Card", "00003 | Quebrado", "#TG@9", "00004 | Pulado"}, lista.Items.Cast(Of String)())
+        Assert.Equal(5, lista.CheckedItems.Count)
         Membro(Of CheckBox)(janela, "chkAll").Checked = False
         Assert.Equal(0, lista.CheckedItems.Count)
         Membro(Of CheckBox)(janela, "chkAll").Checked = True
-        lista.SetItemChecked(3, False)
+        lista.SetItemChecked(4, False)
 
         Clica(janela, "btnGravar")
+        ' The file is closed again: it can be opened for writing with no sharing.
+        File.Open(arquivo, FileMode.Open, FileAccess.Write, FileShare.None).Dispose()
 
         Assert.Equal({"Arquivo foi importado com sucesso"}, Caixas.Textos)
-        Assert.Equal("2 1 1", Membro(Of Label)(janela, "totInseridos").Text & " " & Membro(Of Label)(janela, "TotErros").Text & " " & Membro(Of Label)(janela, "TotNaoInseridos").Text)
+        Assert.Equal("2 2 1", Membro(Of Label)(janela, "totInseridos").Text & " " & Membro(Of Label)(janela, "TotErros").Text & " " & Membro(Of Label)(janela, "TotNaoInseridos").Text)
         Assert.Contains("00003 | Quebrado", Membro(Of ListBox)(janela, "lstErros").Items(0).ToString())
+        Assert.Contains("#TG@9", Membro(Of ListBox)(janela, "lstErros").Items(1).ToString())
         Assert.Contains("00004 | Pulado", Membro(Of ListBox)(janela, "lstNaoInseridos").Items(0).ToString())
         Dim itens As DataTable = Sql("select * from Game order by CodGame")
         Assert.Equal("Jogos|SNES|Mario World|desc #ImportadoAppRalvoRo|12.5|2|SNS-1", Linha(itens.Rows(0), "TipoItem", "Plataforma", "Titulo", "Descricao", "valor", "Regiao", "CodUser"))

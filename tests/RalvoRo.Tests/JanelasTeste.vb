@@ -27,6 +27,15 @@ Public Class JanelasTeste
         Clica(login, "btnprimeiro")
         Assert.Equal("Usuario ou senha incorretos", Caixas.Textos.Last())
         Assert.Single(Caixas.Janelas)
+
+        ' With the database gone, the failure is shown and nothing is said to be saved.
+        File.Delete(Banco)
+        Dim outra As Senha = Abre(New Senha)
+        Membro(Of TextBox)(outra, "txtSenha").Text = "outra"
+        Caixas.Textos.Clear()
+        Clica(outra, "btnSalvar")
+        Assert.Equal("Senha não alterada ", Caixas.Textos.Last())
+        Assert.Equal(2, Caixas.Textos.Count)
     End Sub
 
     <Fact>
@@ -37,6 +46,7 @@ Public Class JanelasTeste
         Assert.Equal("2.0.0.0", Membro(Of Label)(primeira, "Versao").Text)
         Membro(Of TextBox)(primeira, "Nome").Text = "Ana"
         Membro(Of ComboBox)(primeira, "Moeda").SelectedItem = "U$"
+        Clica(primeira, "btnSalvar")
         Membro(Of CheckBox)(primeira, "chkLogin").Checked = True
         Membro(Of CheckBox)(primeira, "chkSenha").Checked = True
         Clica(primeira, "btnSalvar")
@@ -48,11 +58,12 @@ Public Class JanelasTeste
         Assert.False(Membro(Of CheckBox)(segunda, "chkSenha").Enabled)
         Assert.False(Membro(Of CheckBox)(segunda, "chkSenha").Checked)
         Membro(Of TextBox)(segunda, "Nome").Text = "Bia"
+        Membro(Of ComboBox)(segunda, "Referencia").Text = "Um amigo"
         Clica(segunda, "btnSalvar")
 
-        Assert.Equal("1|Bia|0|0", String.Join("|", Sql("select Id, Nome, Login, Senha from Configuracao").Rows.Cast(Of DataRow)().Single().ItemArray))
+        Assert.Equal("1|Bia|0|0|Um amigo", String.Join("|", Sql("select Id, Nome, Login, Senha, Referencia from Configuracao").Rows.Cast(Of DataRow)().Single().ItemArray))
         Assert.All(Caixas.Textos, Sub(texto) Assert.StartsWith("Atualizado com sucesso!", texto))
-        Assert.Equal(2, Caixas.Textos.Count)
+        Assert.Equal(3, Caixas.Textos.Count)
         Assert.DoesNotContain(Chamadas, Function(c) c.StartsWith("GravarMembro("))
     End Sub
 
@@ -146,6 +157,9 @@ Public Class JanelasTeste
 
     <Fact>
     Public Sub ExplorerMontaArvoreEMostraOItem()
+        ' Items with no platform or no type get a folder with no name, and the others stay in place.
+        Sql("insert into Game (TipoItem, Titulo) values ('Jogos', 'Sem plataforma')")
+        Sql("insert into Game (Plataforma, Titulo) values ('SNES', 'Sem tipo')")
         Item("Jogos", "SNES", "Mario", 100, 80.5, "Estante", "SNS-001")
         Item("Consoles", "SNES", "Super Nintendo", 500, 400)
         Item("Jogos", "NES", "Zelda", 50, 30)
@@ -155,9 +169,9 @@ Public Class JanelasTeste
         Dim arvore As TreeView = Membro(Of TreeView)(janela, "TreeView")
         Dim nos = Function(no As TreeNode) String.Join(",", no.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
         Dim snes As TreeNode = arvore.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "SNES")
-        Assert.Equal("SNES,NES", nos(arvore.Nodes(0)))
-        Assert.Equal("Jogos,Consoles", nos(snes))
-        Dim mario As TreeNode = snes.Nodes(0).Nodes(0)
+        Assert.Equal(",SNES,NES", nos(arvore.Nodes(0)))
+        Assert.Equal(",Jogos,Consoles", nos(snes))
+        Dim mario As TreeNode = snes.Nodes(1).Nodes(0)
         Assert.Equal("Mario", mario.Text)
 
         Chama(janela, "TreeView_NodeMouseDoubleClick", arvore, New TreeNodeMouseClickEventArgs(mario, MouseButtons.Left, 2, 0, 0))
@@ -211,6 +225,22 @@ Public Class JanelasTeste
         Membro(Of RadioButton)(janela, "optSimilar").Checked = True
         Clica(janela, "btnUltimo")
         Assert.Equal("4", atual())
+    End Sub
+
+    <Fact>
+    Public Sub SlideMontaArvoreEVoltaAoAnterior()
+        Sql("insert into Game (TipoItem, Titulo) values ('Jogos', 'Sem plataforma')")
+        Item("Jogos", "SNES", "Mario", 1, 1)
+        Item("Jogos", "NES", "Zelda", 1, 1)
+        Dim janela As Slide = Abre(New Slide)
+        Dim arvore As TreeView = Membro(Of TreeView)(janela, "TreeView")
+        Assert.Equal(",SNES,NES", String.Join(",", arvore.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text)))
+        Assert.Equal("Zelda", arvore.Nodes(0).Nodes(2).Nodes(0).Nodes(0).Text)
+
+        Clica(janela, "btnUltimo")
+        Clica(janela, "btnAnterior")
+        Assert.Equal("2|1,00", Membro(Of Label)(janela, "CodGame").Text & "|" & Membro(Of Label)(janela, "valor").Text)
+        Assert.Empty(Caixas.Textos)
     End Sub
 
     <Fact>
