@@ -178,11 +178,7 @@ Public Class Configuracao
         MyCommand.Parameters.AddWithValue("@Email", Email.Text.Replace("'", "´"))
         MyCommand.Parameters.AddWithValue("@Mensagem", Mensagem.Text.Replace("'", "´"))
         ' Insert and update both store the combo's text, typed or chosen from the list.
-        If Acao.Text = "I" Then
-            MyCommand.Parameters.AddWithValue("@Referencia", Referencia.Text.Replace("'", "´"))
-        Else
-            MyCommand.Parameters.AddWithValue("@Referencia", Referencia.Text.Replace("'", "´"))
-        End If
+        MyCommand.Parameters.AddWithValue("@Referencia", Referencia.Text.Replace("'", "´"))
         Dim intCount As Integer = 0
 
         Try
