@@ -1,5 +1,4 @@
 Imports System.Drawing.Imaging
-Imports System.Drawing.Drawing2D
 Imports System.IO
 Imports System.Data.OleDb
 

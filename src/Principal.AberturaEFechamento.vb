@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports RalvoRo.SystemFunctions
 
 Partial Public Class Principal
     Inherits System.Windows.Forms.Form

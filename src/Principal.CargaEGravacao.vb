@@ -1,7 +1,4 @@
 Imports System.Data.OleDb
-Imports System
-Imports System.Drawing.Drawing2D
-Imports System.Drawing
 Imports System.IO
 Imports System.Threading
 Partial Public Class Principal

@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.Data.SqlClient
 
 Public Class Senha
     Public sConn As String
