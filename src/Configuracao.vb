@@ -233,7 +233,7 @@ Public Class Configuracao
 
         Try
             Dim ws As New wsWelletix.RalvoRo
-            Dim tmpServerId As String = ws.GravarMembro(idServer.Text, Nome.Text, Email.Text, Mensagem.Text, Referencia.SelectedItem, idApp.Text, Atualiza, "YOUR_SERVICE_KEY", "", "", "", Application.ProductVersion.ToString, "")
+            Dim tmpServerId As String = ws.GravarMembro(idServer.Text, Nome.Text, Email.Text, Mensagem.Text, Referencia.SelectedItem, idApp.Text, Atualiza, "YOUR_SERVICE_KEY", "", "", "", Application.ProductVersion, "")
 
             ' Enviado: "S" means the send succeeded and "E" means it failed. Either value stops
             ' the automatic send on later saves in this session.

@@ -54,7 +54,6 @@ Public Class Import
     Public Shared Function CreateThumbnail(ByVal PassedImage As Byte(), ByVal LargestSide As Integer) As Byte()
         'add .net reference System.drawing to your project
         Dim ReturnedThumbnailStream As New MemoryStream()
-        Dim ReturnedThumbnail As Byte() = Nothing
         Dim StartingImageStream As New MemoryStream()
         StartingImageStream.Write(PassedImage, 0, PassedImage.Length)
         StartingImageStream.Position = 0
@@ -64,19 +63,17 @@ Public Class Import
         Dim VerticalResizeRatio As Double
         If StartingImage.Height > StartingImage.Width Then
             RequiredHeight = LargestSide
-            VerticalResizeRatio = CDbl(LargestSide / StartingImage.Height)
+            VerticalResizeRatio = LargestSide / StartingImage.Height
             RequiredWidth = CInt(VerticalResizeRatio * StartingImage.Width)
         Else
             RequiredWidth = LargestSide
             Dim HorizontalResizeRatio As Double
-            HorizontalResizeRatio = CDbl(LargestSide / StartingImage.Width)
+            HorizontalResizeRatio = LargestSide / StartingImage.Width
             RequiredHeight = CInt(HorizontalResizeRatio * StartingImage.Height)
         End If
-        Dim ResizedImage As New Bitmap(RequiredWidth, RequiredHeight)
-        ResizedImage = ResizeImage(StartingImage, RequiredWidth, RequiredHeight)
-        ResizedImage.Save(ReturnedThumbnailStream, CType(ImageFormat.Jpeg, Imaging.ImageFormat))
-        ReturnedThumbnail = ReturnedThumbnailStream.ToArray
-        Return ReturnedThumbnail
+        Dim ResizedImage As Bitmap = ResizeImage(StartingImage, RequiredWidth, RequiredHeight)
+        ResizedImage.Save(ReturnedThumbnailStream, ImageFormat.Jpeg)
+        Return ReturnedThumbnailStream.ToArray
     End Function
 
 
@@ -206,11 +203,10 @@ Public Class Import
 
                 Dim result() As String = txtConteudoStr.Split(";")
 
-                Dim cout As Integer = result.Length
-                If cout.Equals("0") Then
+                If result.Length.Equals("0") Then
 
                 Else
-                    If result(0).ToString.Length.Equals("0") Then
+                    If result(0).Length.Equals("0") Then
 
                     Else
 
@@ -296,7 +292,7 @@ Public Class Import
 
                     Try
 
-                        Dim sFoto As String = valDados(5).ToString
+                        Dim sFoto As String = valDados(5)
                         ' Inside the photo text, ";" and "þ" are stored as these two tokens so the
                         ' record and field splits do not cut the Base64 apart. They must be turned
                         ' back before decoding.
@@ -364,7 +360,6 @@ Public Class Import
                         ocmdInsert.Parameters.AddWithValue("?", DbNullToString(valDados(25)))
                         ocmdInsert.Parameters.AddWithValue("?", DbNullToString(valDados(26).Replace("'", "´")))
 
-                        stat = 0
                         stat = ocmdInsert.ExecuteNonQuery
 
                     Catch ex As Exception

@@ -17,7 +17,7 @@ Partial Public Class Principal
 
         cboResolucao.SelectedIndex = 3
 
-        Dim asExec As [String] = Application.ExecutablePath
+        Dim asExec As String = Application.ExecutablePath
 
         ' The database is the executable's path with ".exe" swapped for ".mdb", so
         ' C:\Apps\RalvoRo.exe opens c:\apps\ralvoro.mdb in the same folder.
@@ -316,10 +316,8 @@ Partial Public Class Principal
         If Not IsNothing(Foto.Image) Then
             Try
                 Foto.Image.Save(msCrpt, (Foto.Image.RawFormat))
-                Dim b() As Byte
                 ' The selected resolution index goes to ResizeByteFoto along with the image bytes.
-                b = ResizeByteFoto(msCrpt.GetBuffer(), cboResolucao.SelectedIndex)
-                btBin = b
+                btBin = ResizeByteFoto(msCrpt.GetBuffer(), cboResolucao.SelectedIndex)
                 ' "?" becomes the positional placeholder for [Foto] in the SQL text, and it also
                 ' tells the code below to add a binary parameter.
                 msImage1 = "?"

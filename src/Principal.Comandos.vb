@@ -416,18 +416,15 @@ Partial Public Class Principal
     End Sub
 
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim keycode As Int16 = e.KeyCode
-        ' 27 is Escape. Me.Close goes through Principal_FormClosing, which logs out of the
-        ' service.
-        If keycode = 27 Then
+        ' Me.Close goes through Principal_FormClosing, which logs out of the service.
+        If e.KeyCode = Keys.Escape Then
             If MsgBox("deseja realmente sair do aplicativo Ralvoro?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "RalvoRo") = MsgBoxResult.Yes Then
                 Me.Close()
             End If
         End If
 
-        ' 13 is Enter. It runs the search when a filter field had focus last and saves the item
-        ' otherwise.
-        If keycode = 13 Then
+        ' Enter runs the search when a filter field had focus last and saves the item otherwise.
+        If e.KeyCode = Keys.Enter Then
             If str = "B" Then
                 btnBuscar_Click(Nothing, Nothing)
             Else

@@ -51,8 +51,7 @@ Partial Public Class Principal
                 ' filled first.
                 Using bm As New Bitmap(widthDest, heightDest)
                     Using g As Graphics = Graphics.FromImage(bm)
-                        Dim fillColor As Color = Color.White
-                        Using fillBrush As New SolidBrush(fillColor)
+                        Using fillBrush As New SolidBrush(Color.White)
                             g.FillRectangle(fillBrush, 0, 0, widthDest, heightDest)
                         End Using
 

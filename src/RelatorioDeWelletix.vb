@@ -18,7 +18,7 @@ Public Class RelatorioDeWelletix
         ' "game.mdb" beside the executable.
         msGerenciador = msGerenciador.ToLower().Replace(".exe", ".mdb")
 
-        sConn = ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & (msGerenciador + ";Persist Security Info=False;"))
+        sConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & msGerenciador & ";Persist Security Info=False;"
 
         FiltroRelatorio.SelectedIndex = 0
         FiltroRelatorioItem.SelectedIndex = 0

@@ -18,14 +18,10 @@ Public Class Senha
 
         Dim cnn As OleDbConnection = New OleDbConnection(Me.sConn)
         Dim cmd As OleDbCommand
-        Dim dt As DataTable
-        Dim da As OleDb.OleDbDataAdapter
         Dim retorno As Integer
 
         cmd = New OleDbCommand("update Usuario set [Senha] = ? where [login] = 'Adm' ", cnn)
         cmd.Parameters.AddWithValue("@Senha", txtSenha.Text)
-        dt = New DataTable
-        da = New OleDbDataAdapter(cmd)
 
         retorno = 0
         Try
@@ -35,10 +31,8 @@ Public Class Senha
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
         Finally
             cnn.Close()
-            da.Dispose()
             cmd.Dispose()
             cnn.Dispose()
-            dt.Dispose()
         End Try
 
         If retorno > 0 Then

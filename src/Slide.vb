@@ -527,16 +527,14 @@ Public Class Slide
 
     Private Sub Slide_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' The form has KeyPreview on, so these keys reach it even while a filter box has focus.
-        Dim key As Int16 = e.KeyCode
-
-        If key = Keys.Escape Then
+        If e.KeyCode = Keys.Escape Then
             'Se a tecla apertada for o ESC, fechar o formulario
             Me.Close()
         End If
 
 
         ' Enter restarts from the first item, so typing a filter and pressing Enter applies it.
-        If key = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             btnprimeiro_Click(Nothing, Nothing)
         End If
     End Sub

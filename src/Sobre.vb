@@ -17,9 +17,7 @@ Public Class Sobre
     ''' whichever link or label has focus.
     ''' </summary>
     Private Sub Sobre_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim tecla As Int16 = e.KeyCode
-
-        If tecla = Keys.Escape Then
+        If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub

@@ -29,9 +29,8 @@ Public Class SqlAdm
 
         If txtQuery.Text = "" Then
 
-            ' Only an empty box is refused; spaces alone still reach the database. Style 16 shows
-            ' the error icon.
-            MsgBox("Preencha com a Query", 16)
+            ' Only an empty box is refused; spaces alone still reach the database.
+            MsgBox("Preencha com a Query", MsgBoxStyle.Critical)
             Me.txtQuery.Focus()
             Exit Sub
 
@@ -83,7 +82,7 @@ Public Class SqlAdm
                 gvDados.DataSource = dtSource.DefaultView
 
             Catch ex As Exception
-                MsgBox(ex.Message, 16)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
                 Return RegistosAfectados
             End Try
 
@@ -115,7 +114,7 @@ Public Class SqlAdm
                 End Using
 
             Catch ex As Exception
-                MsgBox(ex.Message, 16)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
                 Return RegistosAfectados
             End Try
         End Using

@@ -869,14 +869,12 @@ Public Class WelletixExplorer
     Private Sub Slide_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' The designer sets KeyPreview, so these keys reach the form even when a child control has
         ' focus.
-        Dim iKeycode As Int16 = e.KeyCode
-
-        If iKeycode = Keys.Escape Then
+        If e.KeyCode = Keys.Escape Then
             Call Close()
         End If
 
         ' Enter reruns the "Primeiro" search with the current filters.
-        If iKeycode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             btnprimeiro_Click(Nothing, Nothing)
         End If
 
