@@ -100,11 +100,11 @@ Partial Public Class Principal
     End Sub
 
     ''' <summary>
-    ''' ShowDialog blocks the caller until the Aguarde form is closed; Form1_Load aborts this
+    ''' ShowDialog blocks the caller until the Aguarde form is closed; Principal_Load aborts this
     ''' thread when the load ends, and the window is closed with it. Under Mono ShowDialog also
     ''' disables the main window from this thread, which can fail while that window paints.
     ''' </summary>
-    Private Sub Aguarde2()
+    Private Sub MostraAguarde()
         Dim a As New Aguarde
         Try
             a.ShowDialog()

@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class Principal
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Principal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         sbAcao.Text = "Carregando a Tela ... Aguarde"
         Application.DoEvents()
@@ -12,8 +12,8 @@ Partial Public Class Principal
         stBar.Maximum = 5
         stBar.Value = 0
 
-        Dim thread_aguarde2 As Thread = New Thread(AddressOf Aguarde2)
-        thread_aguarde2.Start()
+        Dim threadAguarde As Thread = New Thread(AddressOf MostraAguarde)
+        threadAguarde.Start()
 
         cboResolucao.SelectedIndex = 3
 
@@ -65,7 +65,7 @@ Partial Public Class Principal
 
         End Try
 
-        LimpaForumulario()
+        LimpaFormulario()
 
         Try
             CarregaAd()
@@ -85,7 +85,7 @@ Partial Public Class Principal
 
         InformaQtdWs()
 
-        thread_aguarde2.Abort()
+        threadAguarde.Abort()
 
         stBar.Value = 5
         sbAcao.Text = "Tela carregada ... Ok"
@@ -123,7 +123,7 @@ Partial Public Class Principal
 
     End Sub
 
-    Private Sub SomaGeral2()
+    Private Sub SomaGeralPago()
 
         Dim conn As New OleDbConnection(sConn)
         conn.Open()
@@ -197,7 +197,7 @@ Partial Public Class Principal
 
         'soma total
         SomaGeral()
-        SomaGeral2()
+        SomaGeralPago()
     End Sub
 
     Private Sub btnGravar_Click(sender As Object, e As System.EventArgs) Handles btnGravar.Click
@@ -246,10 +246,10 @@ Partial Public Class Principal
         Dim SqlStr As String
 
         Dim btBin As Byte()
-        Dim btLght As Integer
+        Dim linhas As Integer
 
-        Dim msCrpt As MemoryStream
-        Dim msImage1 As String
+        Dim msFoto As MemoryStream
+        Dim sqlFoto As String
         Dim cmd As OleDbCommand
 
         Dim sCaixa, sManual, sOriginal, regiao, avaliacao, sCartucho, sDuster, sProtetores, sCd, sBerco As String
@@ -309,25 +309,25 @@ Partial Public Class Principal
             avaliacao = 3
         End If
 
-        msCrpt = New MemoryStream
+        msFoto = New MemoryStream
 
         ' With no photo, or when saving it fails, the SQL gets the literal NULL. On update this
         ' clears any stored photo.
         If Not IsNothing(Foto.Image) Then
             Try
-                Foto.Image.Save(msCrpt, (Foto.Image.RawFormat))
+                Foto.Image.Save(msFoto, (Foto.Image.RawFormat))
                 ' The selected resolution index goes to ResizeByteFoto along with the image bytes.
-                btBin = ResizeByteFoto(msCrpt.GetBuffer(), cboResolucao.SelectedIndex)
+                btBin = ResizeByteFoto(msFoto.GetBuffer(), cboResolucao.SelectedIndex)
                 ' "?" becomes the positional placeholder for [Foto] in the SQL text, and it also
                 ' tells the code below to add a binary parameter.
-                msImage1 = "?"
+                sqlFoto = "?"
             Catch ex As Exception
                 btBin = Nothing
-                msImage1 = "NULL"
+                sqlFoto = "NULL"
             End Try
         Else
             btBin = Nothing
-            msImage1 = "NULL"
+            sqlFoto = "NULL"
         End If
 
         stBar.Value = 3
@@ -356,7 +356,7 @@ Partial Public Class Principal
                      Local1.Text.Replace("'", "´") & "','" & _
                      Local2.Text.Replace("'", "´") & "','" & _
                      Local3.Text.Replace("'", "´") & "'," & _
-                     msImage1 & "," & _
+                     sqlFoto & "," & _
                      valor.Text.Replace(".", "").Replace(",", ".") & ",'" & _
                      TipoItem.SelectedItem.replace("'", "´") & "','" & _
                      CodUser.Text.replace("'", "´") & "'" & "," & _
@@ -385,7 +385,7 @@ Partial Public Class Principal
              Local1.Text.Replace("'", "´") & "', [Local2] = '" & _
              Local2.Text.Replace("'", "´") & "', [Local3] = '" & _
              Local3.Text.Replace("'", "´") & "', [Foto] = " & _
-             msImage1 & ", [valor] = " & _
+             sqlFoto & ", [valor] = " & _
              valor.Text.Replace(".", "").Replace(",", ".") & ", [TipoItem] = '" & _
              TipoItem.SelectedItem.replace("'", "´") & "', [CodUser] = '" & _
              CodUser.Text.replace("'", "´") & "', [ValorPago] = " & _
@@ -407,8 +407,8 @@ Partial Public Class Principal
         ' [codgame] = ?", so the image parameter must be added before the code parameter. With no
         ' photo, the code parameter is the only one.
         cmd = New OleDbCommand(SqlStr, conn)
-        If msImage1 = "?" Then
-            cmd.Parameters.Add(msImage1, OleDbType.Binary).Value = btBin
+        If sqlFoto = "?" Then
+            cmd.Parameters.Add(sqlFoto, OleDbType.Binary).Value = btBin
         End If
         If CodGame.Text <> "0" Then
             cmd.Parameters.Add("codgame", OleDbType.Double).Value = Val(CodGame.Text)
@@ -416,20 +416,20 @@ Partial Public Class Principal
 
         stBar.Value = 4
 
-        btLght = 0
+        linhas = 0
 
         Try
-            btLght = cmd.ExecuteNonQuery()
+            linhas = cmd.ExecuteNonQuery()
             stBar.Value = 5
             sbAcao.Text = "Item Gravado ... Ok "
 
             ' ExecuteNonQuery returns the number of rows affected; an update of a code that no
             ' longer exists returns 0 and shows the failure message.
-            If btLght > 0 Then
+            If linhas > 0 Then
                 MsgBox("Item Gravado com sucesso", MsgBoxStyle.Information, "Ralvoro")
                 ' The list is searched again only when chkAtualiza is checked.
                 If chkAtualiza.Checked Then btnBuscar_Click(Nothing, Nothing)
-                LimpaForumulario()
+                LimpaFormulario()
             Else
                 MsgBox("Item não registrado, verifique", MsgBoxStyle.Critical, "Ralvoro")
             End If
@@ -445,7 +445,7 @@ Partial Public Class Principal
         GC.Collect()
         System.GC.WaitForPendingFinalizers()
 
-        str = ""
+        acaoEnter = ""
 
     End Sub
 

@@ -14,11 +14,11 @@ Partial Public Class Principal
 
         If MsgBox("deseja realmente excluir o item " & Titulo.Text & "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "RalvoRo") = MsgBoxResult.Yes Then
 
-            Dim Conexap As New OleDbConnection(sConn)
-            Conexap.Open()
+            Dim Conexao As New OleDbConnection(sConn)
+            Conexao.Open()
 
             Dim textoDelete As String = "delete from [Game] where [codgame] = ?"
-            Dim dcDelete As New OleDbCommand(textoDelete, Conexap)
+            Dim dcDelete As New OleDbCommand(textoDelete, Conexao)
             dcDelete.Parameters.AddWithValue("?", CodGame.Text)
             Dim linhas As Integer = 0
 
@@ -31,16 +31,16 @@ Partial Public Class Principal
                     ' The grid is refreshed before the form is cleared. The refresh also resets
                     ' the Enter-key mode to save.
                     btnBuscar_Click(Nothing, Nothing)
-                    LimpaForumulario()
+                    LimpaFormulario()
                 Else
                     MsgBox("Item não excluido, verifique", MsgBoxStyle.Critical, "Ralvoro")
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
             Finally
-                Conexap.Close()
+                Conexao.Close()
                 dcDelete.Dispose()
-                Conexap.Dispose()
+                Conexao.Dispose()
             End Try
 
         End If
@@ -49,8 +49,8 @@ Partial Public Class Principal
 
     Private Sub SomaFiltro()
 
-        Dim Conexap As New OleDbConnection(sConn)
-        Conexap.Open()
+        Dim Conexao As New OleDbConnection(sConn)
+        Conexao.Open()
 
 
         Dim dt As DataTable
@@ -59,7 +59,7 @@ Partial Public Class Principal
         Dim parametros As New List(Of Object)
 
         ' This where clause and its parameter order must stay in step with btnBuscar_Click, or the
-        ' total stops describing the rows in the grid. SomaFiltro2 has the same rule.
+        ' total stops describing the rows in the grid. SomaFiltroPago has the same rule.
         Dim textoSoma As String = "Select sum([Valor]) as valor from Game where (  [descricao] like ? or [titulo] like ? or  [Codgame] = ?) "
         parametros.Add("%" & txtFiltro.Text.Replace("'", "´") & "%")
         parametros.Add("%" & txtFiltro.Text.Replace("'", "´") & "%")
@@ -82,7 +82,7 @@ Partial Public Class Principal
             parametros.Add("%" & LocalFiltro.Text.Trim & "%")
         End If
 
-        dcSoma = New OleDbCommand(textoSoma, Conexap)
+        dcSoma = New OleDbCommand(textoSoma, Conexao)
         For Each parametro As Object In parametros
             dcSoma.Parameters.AddWithValue("?", parametro)
         Next
@@ -104,19 +104,19 @@ Partial Public Class Principal
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
         Finally
-            Conexap.Close()
+            Conexao.Close()
             da.Dispose()
             dcSoma.Dispose()
-            Conexap.Dispose()
+            Conexao.Dispose()
             dt.Dispose()
         End Try
 
     End Sub
 
-    Private Sub SomaFiltro2()
+    Private Sub SomaFiltroPago()
 
-        Dim Conexap As New OleDbConnection(sConn)
-        Conexap.Open()
+        Dim Conexao As New OleDbConnection(sConn)
+        Conexao.Open()
 
 
         Dim dt As DataTable
@@ -146,7 +146,7 @@ Partial Public Class Principal
             parametros.Add("%" & LocalFiltro.Text.Trim & "%")
         End If
 
-        dcSoma = New OleDbCommand(textoSoma, Conexap)
+        dcSoma = New OleDbCommand(textoSoma, Conexao)
         For Each parametro As Object In parametros
             dcSoma.Parameters.AddWithValue("?", parametro)
         Next
@@ -165,10 +165,10 @@ Partial Public Class Principal
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
         Finally
-            Conexap.Close()
+            Conexao.Close()
             da.Dispose()
             dcSoma.Dispose()
-            Conexap.Dispose()
+            Conexao.Dispose()
             dt.Dispose()
         End Try
 
@@ -183,8 +183,8 @@ Partial Public Class Principal
         stBar.Maximum = 5
         stBar.Value = 0
 
-        Dim Conexap As New OleDbConnection(sConn)
-        Conexap.Open()
+        Dim Conexao As New OleDbConnection(sConn)
+        Conexao.Open()
         stBar.Value = 1
         Dim dt As DataTable
         Dim da As OleDbDataAdapter
@@ -226,7 +226,7 @@ Partial Public Class Principal
 
         stBar.Value = 2
 
-        dcSelect = New OleDbCommand(textoSelect, Conexap)
+        dcSelect = New OleDbCommand(textoSelect, Conexao)
         For Each parametro As Object In parametros
             dcSelect.Parameters.AddWithValue("?", parametro)
         Next
@@ -262,23 +262,23 @@ Partial Public Class Principal
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
         Finally
-            Conexap.Close()
+            Conexao.Close()
             da.Dispose()
             dcSelect.Dispose()
-            Conexap.Dispose()
+            Conexao.Dispose()
             dt.Dispose()
         End Try
 
         ' The totals run after the grid's Finally, each with its own connection. They refresh even
         ' when the grid query failed, and each shows its own error.
         SomaFiltro()
-        SomaFiltro2()
+        SomaFiltroPago()
 
         stBar.Value = 5
         sbAcao.Text = "Grid atualizado ... Ok "
 
         ' Clearing the flag makes Enter save again until a filter control regains focus.
-        str = ""
+        acaoEnter = ""
 
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class Principal
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZoom.Click
+    Private Sub btnZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZoom.Click
 
         frmFoto.iFoto.Image = Foto.Image
         frmFoto.Text = "Foto de " & Titulo.Text
@@ -325,7 +325,7 @@ Partial Public Class Principal
     End Sub
 
 
-    Private Sub SobreToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem2.Click
+    Private Sub SobreToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem2.Click
         Sobre.ShowDialog()
     End Sub
 
@@ -340,8 +340,8 @@ Partial Public Class Principal
     Private Sub SaveFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog2.FileOk
 
 
-        Dim Conexap As New OleDbConnection(sConn)
-        Conexap.Open()
+        Dim Conexao As New OleDbConnection(sConn)
+        Conexao.Open()
 
 
         Dim ds As DataSet
@@ -373,7 +373,7 @@ Partial Public Class Principal
         End If
 
 
-        dcSelect = New OleDbCommand(textoSelect, Conexap)
+        dcSelect = New OleDbCommand(textoSelect, Conexao)
         For Each parametro As Object In parametros
             dcSelect.Parameters.AddWithValue("?", parametro)
         Next
@@ -389,10 +389,10 @@ Partial Public Class Principal
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
             Exit Sub
         Finally
-            Conexap.Close()
+            Conexao.Close()
             da.Dispose()
             dcSelect.Dispose()
-            Conexap.Dispose()
+            Conexao.Dispose()
         End Try
 
 
@@ -415,7 +415,7 @@ Partial Public Class Principal
         Senha.ShowDialog()
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Principal_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Me.Close goes through Principal_FormClosing, which logs out of the service.
         If e.KeyCode = Keys.Escape Then
             If MsgBox("deseja realmente sair do aplicativo Ralvoro?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "RalvoRo") = MsgBoxResult.Yes Then
@@ -425,7 +425,7 @@ Partial Public Class Principal
 
         ' Enter runs the search when a filter field had focus last and saves the item otherwise.
         If e.KeyCode = Keys.Enter Then
-            If str = "B" Then
+            If acaoEnter = "B" Then
                 btnBuscar_Click(Nothing, Nothing)
             Else
                 btnGravar_Click(Nothing, Nothing)
@@ -435,22 +435,22 @@ Partial Public Class Principal
     End Sub
 
     Private Sub txtFiltro_Focus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFiltro.Enter
-        str = "B"
+        acaoEnter = "B"
     End Sub
 
     Private Sub LocalFiltro_Focus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LocalFiltro.Enter
-        str = "B"
+        acaoEnter = "B"
     End Sub
 
     Private Sub TipoItemFiltro_Focus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TipoItemFiltro.Enter
-        str = "B"
+        acaoEnter = "B"
     End Sub
 
     Private Sub PlataformaFiltro_Focus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlataformaFiltro.Enter
-        str = "B"
+        acaoEnter = "B"
     End Sub
 
-    Private Sub SairToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SairToolStripMenuItem1.Click
+    Private Sub SairToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SairToolStripMenuItem1.Click
 
         If MsgBox("deseja realmente sair do aplicativo Ralvoro?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "RalvoRo") = MsgBoxResult.Yes Then
 
@@ -470,11 +470,11 @@ Partial Public Class Principal
         End If
     End Sub
 
-    Private Sub SobreToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SobreToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Sobre.ShowDialog()
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles AdLink4.LinkClicked
+    Private Sub AdLink4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles AdLink4.LinkClicked
         System.Diagnostics.Process.Start("http://www.advertiser.example")
     End Sub
 
@@ -509,7 +509,7 @@ Partial Public Class Principal
         Foto.Image = Me.ImageList1.Images(0)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkZenbeNix.LinkClicked
+    Private Sub LinkZenbeNix_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkZenbeNix.LinkClicked
         System.Diagnostics.Process.Start("http://www.developer.example")
     End Sub
 

@@ -58,23 +58,22 @@ Partial Public Class Principal
                         inStream.Position = 0
                         Using thumb As Image = Image.FromStream(inStream)
 
-                            ' widthRatio holds the aspect of the box and heightRatio the aspect of
-                            ' the source, despite their names. Comparing them decides whether
-                            ' height or width is the limiting side.
-                            Dim widthRatio As Decimal = Decimal.Divide(widthDest, heightDest)
-                            Dim heightRatio As Decimal = Decimal.Divide(widthSrc, heightSrc)
+                            ' Comparing the aspect of the box with that of the source decides
+                            ' whether height or width is the limiting side.
+                            Dim boxRatio As Decimal = Decimal.Divide(widthDest, heightDest)
+                            Dim sourceRatio As Decimal = Decimal.Divide(widthSrc, heightSrc)
 
                             ' A source narrower than the box is fitted to the box height. For
                             ' example, 300x600 into 250x200 gives ratios 1.25 and 0.5, so hSrc =
                             ' 200 and wSrc = floor(0.5 * 200) = 100.
-                            If widthRatio > heightRatio Then
+                            If boxRatio > sourceRatio Then
                                 hSrc = heightDest
-                                wSrc = Math.Floor(Decimal.Multiply(heightRatio, heightDest))
+                                wSrc = Math.Floor(Decimal.Multiply(sourceRatio, heightDest))
                             Else
                                 ' A source as wide as or wider than the box is fitted to the box
                                 ' width. For example, 800x600 into 250x200 gives wSrc = 250 and
                                 ' hSrc = floor(250 / 1.333...) = 187.
-                                hSrc = Math.Floor(Decimal.Divide(widthDest, heightRatio))
+                                hSrc = Math.Floor(Decimal.Divide(widthDest, sourceRatio))
                                 wSrc = widthDest
                             End If
 
@@ -106,7 +105,7 @@ Partial Public Class Principal
     ''' type, platform, locations, contents, condition, region and rating for entering similar items
     ''' in a row. Everything after the If is always reset.
     ''' </summary>
-    Public Sub LimpaForumulario()
+    Public Sub LimpaFormulario()
         If Me.chkLimpa.Checked = False Then
             Me.TipoItem.SelectedIndex = -1
             Me.Plataforma.SelectedIndex = -1
@@ -370,7 +369,7 @@ Partial Public Class Principal
 
     ''' <summary>
     ''' Loads one Game record into the form. stBar steps from 0 to 5 to show progress. If the record
-    ''' is not found or the load fails, the form stays as LimpaForumulario left it.
+    ''' is not found or the load fails, the form stays as LimpaFormulario left it.
     ''' </summary>
     Public Sub PesquisaRegistro(ByVal Cod As Integer)
         Me.sbAcao.Text = "Carregando Item ... Aguarde"
@@ -380,7 +379,7 @@ Partial Public Class Principal
         Me.stBar.Value = 0
         ' Clearing first stops fields of the previously shown item from remaining when the new
         ' record leaves them NULL.
-        LimpaForumulario()
+        LimpaFormulario()
         Me.stBar.Value = 1
         Dim Conn As New OleDb.OleDbConnection(Me.sConn)
         ' Open is outside the Try, so a connection failure goes to the caller. In that case stBar
@@ -640,7 +639,7 @@ Partial Public Class Principal
     ''' Discards the current entry, reloads the grid and returns focus to the first input.
     ''' </summary>
     Private Sub btnCancelar_Click(sender As Object, e As System.EventArgs) Handles btnCancelar.Click
-        LimpaForumulario()
+        LimpaFormulario()
         CarregaGrid()
         Me.Plataforma.Focus()
     End Sub

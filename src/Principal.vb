@@ -116,7 +116,7 @@ Partial Public Class Principal
     ''' The field starts as an empty string rather than Nothing. Instance String methods called on
     ''' it before the first assignment therefore do not throw.
     ''' </summary>
-    Private str As String = ""
+    Private acaoEnter As String = ""
 
     ''' <summary>
     ''' InitializeComponent must stay the first statement. Every WithEvents field below is Nothing

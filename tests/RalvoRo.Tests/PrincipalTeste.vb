@@ -176,11 +176,11 @@ Public Class PrincipalTeste
         Dim filtro As TextBox = Membro(Of TextBox)(janela, "txtFiltro")
         filtro.Focus()
         filtro.Text = "Zelda"
-        Chama(janela, "Form1_KeyDown", janela, New KeyEventArgs(Keys.Enter))
+        Chama(janela, "Principal_KeyDown", janela, New KeyEventArgs(Keys.Enter))
         Assert.Equal("1", Membro(Of Label)(janela, "Total").Text)
 
         Clica(janela, "btnBuscar")
-        Chama(janela, "Form1_KeyDown", janela, New KeyEventArgs(Keys.Enter))
+        Chama(janela, "Principal_KeyDown", janela, New KeyEventArgs(Keys.Enter))
         Assert.Equal({"O tipo do item é obrigatorio"}, Caixas.Textos)
     End Sub
 
@@ -267,11 +267,11 @@ Public Class PrincipalTeste
     Public Sub EscapePerguntaEDesconectaAoSair()
         Dim janela As Principal = AbrePrincipal()
         Caixas.Respostas.Enqueue(DialogResult.No)
-        Chama(janela, "Form1_KeyDown", janela, New KeyEventArgs(Keys.Escape))
+        Chama(janela, "Principal_KeyDown", janela, New KeyEventArgs(Keys.Escape))
         Assert.True(janela.Visible)
 
         Caixas.Respostas.Enqueue(DialogResult.Yes)
-        Chama(janela, "Form1_KeyDown", janela, New KeyEventArgs(Keys.Escape))
+        Chama(janela, "Principal_KeyDown", janela, New KeyEventArgs(Keys.Escape))
         Assert.False(janela.Visible)
         Assert.Equal({"deseja realmente sair do aplicativo Ralvoro?", "deseja realmente sair do aplicativo Ralvoro?"}, Caixas.Textos)
         Assert.True(Espera(Function() Chamadas.Any(Function(c) c.StartsWith("LogOut("))))
