@@ -22,7 +22,7 @@ Public Class Configuracao
 
         Me.Versao.Text = Application.ProductVersion
     End Sub
-    Private Sub LimpaForumulario()
+    Private Sub LimpaFormulario()
         NomeWelletix.Text = ""
         Nome.Text = ""
         chkAtualizacao.Checked = False
@@ -54,7 +54,7 @@ Public Class Configuracao
     ''' ("U").
     ''' </summary>
     Public Sub CarregaConfiguracao(ByVal Cod As Integer)
-        LimpaForumulario()
+        LimpaFormulario()
 
         Dim ConnOleDB As New OleDbConnection(sConn)
         ConnOleDB.Open()

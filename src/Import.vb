@@ -6,7 +6,7 @@ Public Class Import
 
     Public sConn As String
 
-    Private Sub Export_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Import_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strPathApp As String = Application.ExecutablePath
         ' The database sits beside the executable under the same name with .mdb:
         ' "C:\App\Welletix.exe" becomes "c:\app\welletix.mdb".
@@ -103,69 +103,67 @@ Public Class Import
                 Dim height As Integer = source.Height
                 Dim width As Integer = source.Width
 
-                Dim newheigth As Integer = 250
-                Dim newwight As Integer = 200
+                Dim canvasWidth As Integer = 250
+                Dim canvasHeight As Integer = 200
 
                 Dim newHeightCalculated As Integer = 0
                 Dim newWidthCalculated As Integer = 0
 
                 If TipoSize = 0 Then
-                    newheigth = 200
-                    newwight = 160
+                    canvasWidth = 200
+                    canvasHeight = 160
                 ElseIf TipoSize = 1 Then
-                    newheigth = 250
-                    newwight = 200
+                    canvasWidth = 250
+                    canvasHeight = 200
                 ElseIf TipoSize = 2 Then
-                    newheigth = 450
-                    newwight = 400
+                    canvasWidth = 450
+                    canvasHeight = 400
                 ElseIf TipoSize = 3 Then
-                    newheigth = 800
-                    newwight = 600
+                    canvasWidth = 800
+                    canvasHeight = 600
                 ElseIf TipoSize = 4 Then
-                    newheigth = 1280
-                    newwight = 800
+                    canvasWidth = 1280
+                    canvasHeight = 800
                 Else
-                    newheigth = 200
-                    newwight = 160
+                    canvasWidth = 200
+                    canvasHeight = 160
                 End If
 
-                ' The first Bitmap argument is the width, so newheigth is the canvas width and
-                ' newwight its height. TipoSize 1 gives 250 wide by 200 tall, as the combo shows.
-                Using Bmp As New Bitmap(newheigth, newwight)
+                ' TipoSize 1 gives 250 wide by 200 tall, as the combo shows.
+                Using Bmp As New Bitmap(canvasWidth, canvasHeight)
 
                     Using grPhoto As Graphics = Graphics.FromImage(Bmp)
                         Using bgBrush = New SolidBrush(Color.White)
-                            grPhoto.FillRectangle(bgBrush, 0, 0, newheigth, newwight)
+                            grPhoto.FillRectangle(bgBrush, 0, 0, canvasWidth, canvasHeight)
                         End Using
 
                         ms.Position = 0
                         Using thumb As Image = System.Drawing.Image.FromStream(ms)
 
-                            Dim x As Decimal = Decimal.Divide(newheigth, newwight)
-                            Dim y As Decimal = Decimal.Divide(width, height)
+                            Dim canvasRatio As Decimal = Decimal.Divide(canvasWidth, canvasHeight)
+                            Dim photoRatio As Decimal = Decimal.Divide(width, height)
 
-                            ' x is the canvas width/height ratio and y the photo's. Example: a
-                            ' 1000 x 500 photo on 250 x 200 gives x = 1.25 and y = 2. The photo is
-                            ' then drawn 250 x 125, with posY = 38.
-                            If x > y Then
-                                newHeightCalculated = newwight
-                                newWidthCalculated = Math.Floor(y * newwight)
+                            ' Example: a 1000 x 500 photo on 250 x 200 gives canvasRatio = 1.25 and
+                            ' photoRatio = 2. The photo is then drawn 250 x 125, with posY = 38.
+                            If canvasRatio > photoRatio Then
+                                newHeightCalculated = canvasHeight
+                                newWidthCalculated = Math.Floor(photoRatio * canvasHeight)
                             Else
-                                newHeightCalculated = Math.Floor(newheigth / y)
-                                newWidthCalculated = newheigth
+                                newHeightCalculated = Math.Floor(canvasWidth / photoRatio)
+                                newWidthCalculated = canvasWidth
                             End If
 
                             ' These caps keep the drawn size within the canvas.
-                            If newWidthCalculated > newheigth Then newWidthCalculated = newheigth
-                            If newHeightCalculated > newwight Then newHeightCalculated = newwight
+                            If newWidthCalculated > canvasWidth Then newWidthCalculated = canvasWidth
+                            If newHeightCalculated > canvasHeight Then newHeightCalculated = canvasHeight
 
                             Dim posX As Integer = 0
                             Dim posY As Integer = 0
 
                             ' Centres the photo. Example: a 500 x 1000 photo on 250 x 200 is drawn
                             ' 100 x 200, with posX = 75.
-                            If newWidthCalculated < newheigth Then posX = CInt((newheigth - newWidthCalculated) / 2)
-                            If newHeightCalculated < newwight Then posY = CInt((newwight - newHeightCalculated) / 2)
+                            If newWidthCalculated < canvasWidth Then posX = CInt((canvasWidth - newWidthCalculated) / 2)
+                            If newHeightCalculated < canvasHeight Then posY = CInt((canvasHeight - newHeightCalculated) / 2)
 
                             grPhoto.DrawImage(thumb, posX, posY, newWidthCalculated, newHeightCalculated)
 
@@ -288,7 +286,7 @@ Public Class Import
                     Dim valDados As String() = result(j).Split("þ")
 
                     Dim foto As Byte()
-                    Dim NomeFoto As String
+                    Dim sqlFoto As String
 
                     Try
 
@@ -304,10 +302,10 @@ Public Class Import
                         ' With no selection (-1) the size falls back to 200 x 160.
                         foto = ResizeByteFoto(foto, cboResolucao.SelectedIndex)
 
-                        NomeFoto = "?"
+                        sqlFoto = "?"
                     Catch ex As Exception
                         foto = Nothing
-                        NomeFoto = "NULL"
+                        sqlFoto = "NULL"
                     End Try
 
                     Dim stat As Integer = 0
@@ -318,7 +316,7 @@ Public Class Import
                         ' is written into the SQL as "?" or as the literal NULL, depending on
                         ' whether the photo could be decoded.
                         Dim sqlStr As String = "insert into [Game] ( [Plataforma], [Titulo], [Descricao], [Data], [Caixa], [Manual], [Original], [Local], [Local2], [Local3], [Foto], [valor],[TipoItem], [CodUser], [ValorPago], [regiao], [avaliacao], [cartucho], [duster], [Protetores], [CD], [Berco], [Panfleto], [Poster], [NF], [Lacrado], [Raridade] ) values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
-                                   NomeFoto & ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ? )"
+                                   sqlFoto & ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ? )"
 
                         Dim ocmdInsert As New OleDbCommand(sqlStr, objConn)
 
@@ -339,7 +337,7 @@ Public Class Import
                         ' The photo parameter is added only when its slot is "?". With NULL
                         ' written in the SQL, skipping it keeps every later value lined up with
                         ' its column.
-                        If NomeFoto = "?" Then ocmdInsert.Parameters.Add(NomeFoto, OleDb.OleDbType.Binary).Value = foto
+                        If sqlFoto = "?" Then ocmdInsert.Parameters.Add(sqlFoto, OleDb.OleDbType.Binary).Value = foto
 
                         ' The value arrives with "." as decimal mark and is passed as text with
                         ' ",", so "12.50" becomes "12,50".

@@ -10,15 +10,15 @@ Public Class RelatorioDeWelletix
     ''' </summary>
     Public sConn As String
 
-    Private Sub relatorioWelletix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RelatorioDeWelletix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim msGerenciador As String = System.Windows.Forms.Application.ExecutablePath
+        Dim sDataSource As String = System.Windows.Forms.Application.ExecutablePath
 
         ' Replace is case-sensitive, so the path is lowercased first, e.g. "Game.EXE" becomes
         ' "game.mdb" beside the executable.
-        msGerenciador = msGerenciador.ToLower().Replace(".exe", ".mdb")
+        sDataSource = sDataSource.ToLower().Replace(".exe", ".mdb")
 
-        sConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & msGerenciador & ";Persist Security Info=False;"
+        sConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sDataSource & ";Persist Security Info=False;"
 
         FiltroRelatorio.SelectedIndex = 0
         FiltroRelatorioItem.SelectedIndex = 0
@@ -77,9 +77,9 @@ Public Class RelatorioDeWelletix
             oAdp.Fill(oData)
             gvrelatorio.DataSource = oData.DefaultView
 
-        Catch be_1 As Exception
+        Catch ex As Exception
 
-            MsgBox(be_1.Message, MsgBoxStyle.Critical, "Ralvoro")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
 
         Finally
 
@@ -140,9 +140,9 @@ Public Class RelatorioDeWelletix
             oAdp.Fill(oData)
             gvWelletix.DataSource = oData.DefaultView
 
-        Catch be_1 As Exception
+        Catch ex As Exception
 
-            MsgBox(be_1.Message, MsgBoxStyle.Critical, "Ralvoro")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
 
         Finally
 
@@ -206,9 +206,9 @@ Public Class RelatorioDeWelletix
 
 
 
-        Catch be_1 As Exception
+        Catch ex As Exception
 
-            MsgBox(be_1.Message, MsgBoxStyle.Critical, "Ralvoro")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Ralvoro")
 
         Finally
 

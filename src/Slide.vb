@@ -16,13 +16,13 @@ Public Class Slide
 
 
         LimpaFormulario()
-        carregTreeview()
+        CarregaTreeview()
         ' This shows the first item that matches the filters, which start empty. LimpaFormulario
         ' has just set CodGame to 0, so navigation starts from a known position.
         btnprimeiro_Click(Nothing, Nothing)
     End Sub
 #Region "TREEVIEW"
-    Private Sub carregTreeview()
+    Private Sub CarregaTreeview()
 
         ' Redrawing is suspended while every platform, type and item node is added, and resumed
         ' before the root is expanded.

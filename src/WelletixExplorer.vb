@@ -11,7 +11,7 @@ Public Class WelletixExplorer
     ''' The order matters: sConn must be set before the tree and the first record load, because
     ''' every query builds its connection from it.
     ''' </summary>
-    Private Sub Slide_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WelletixExplorer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'carrega Conexao geral com o BD
         ' Conexcao Com o Banco de dados 
         sConn = Application.ExecutablePath
@@ -26,7 +26,7 @@ Public Class WelletixExplorer
         Call LimpaFormulario()
 
         'carrega Tree
-        call carregTreeview()
+        call CarregaTreeview()
 
 
         ' Shows the first item that passes the default filters as soon as the form opens; the
@@ -35,7 +35,7 @@ Public Class WelletixExplorer
 
     End Sub
 
-    Private Sub carregTreeview()
+    Private Sub CarregaTreeview()
         'Carregando Dispositivos
         TreeView.BeginUpdate()
         TreeView.Nodes.Clear()
@@ -866,7 +866,7 @@ Public Class WelletixExplorer
 
     End Function
 
-    Private Sub Slide_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub WelletixExplorer_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' The designer sets KeyPreview, so these keys reach the form even when a child control has
         ' focus.
         If e.KeyCode = Keys.Escape Then

@@ -209,7 +209,7 @@ Public Class JanelasTeste
         Assert.Equal("4", atual())
         Membro(Of CheckBox)(janela, "chkTodasRegioes").Checked = False
         Membro(Of RadioButton)(janela, "BRA").Checked = True
-        Chama(janela, "Slide_KeyDown", janela, New KeyEventArgs(Keys.Enter))
+        Chama(janela, "WelletixExplorer_KeyDown", janela, New KeyEventArgs(Keys.Enter))
         Assert.Equal("1", atual())
 
         Membro(Of TextBox)(janela, "TituloFiltro").Text = ""
