@@ -61,12 +61,12 @@ Public Class Slide
         Dim bdCon As New System.Data.OleDb.OleDbConnection(sConn)
         bdCon.Open()
 
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand("Select distinct [Plataforma] from Game", bdCon)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand("Select distinct [Plataforma] from Game", bdCon)
 
         Dim dt1 As New System.Data.DataTable
-        Dim bda_Sec1 As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_Sec1.Fill(dt1)
+            bdAdapter.Fill(dt1)
 
             Dim i As Integer
             For i = 0 To (dt1.Rows.Count - 1)
@@ -94,8 +94,8 @@ Public Class Slide
         Finally
 
             bdCon.Close()
-            bda_Sec1.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt1.Dispose()
 
@@ -106,12 +106,12 @@ Public Class Slide
 
         Dim bdCon As New System.Data.OleDb.OleDbConnection(sConn)
         bdCon.Open()
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand("Select distinct [TipoItem] from Game where [plataforma] = ? ", bdCon)
-        bdcmd1.Parameters.AddWithValue("@Plataforma", Plataforma)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand("Select distinct [TipoItem] from Game where [plataforma] = ? ", bdCon)
+        bdCmd.Parameters.AddWithValue("@Plataforma", Plataforma)
         Dim dt1 As New System.Data.DataTable
-        Dim bda_Sec1 As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_Sec1.Fill(dt1)
+            bdAdapter.Fill(dt1)
 
             Dim i As Integer
             For i = 0 To (dt1.Rows.Count - 1)
@@ -137,8 +137,8 @@ Public Class Slide
         Finally
 
             bdCon.Close()
-            bda_Sec1.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt1.Dispose()
 
@@ -149,13 +149,13 @@ Public Class Slide
 
         Dim bdCon As New System.Data.OleDb.OleDbConnection(sConn)
         bdCon.Open()
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand("Select [CodGame] , [Titulo] from Game where [plataforma] = ? and [TipoItem] = ? order by titulo ", bdCon)
-        bdcmd1.Parameters.AddWithValue("@Plataforma", Plataforma)
-        bdcmd1.Parameters.AddWithValue("@TipoItem", TipoItem)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand("Select [CodGame] , [Titulo] from Game where [plataforma] = ? and [TipoItem] = ? order by titulo ", bdCon)
+        bdCmd.Parameters.AddWithValue("@Plataforma", Plataforma)
+        bdCmd.Parameters.AddWithValue("@TipoItem", TipoItem)
         Dim dt1 As New System.Data.DataTable
-        Dim bda_Sec1 As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_Sec1.Fill(dt1)
+            bdAdapter.Fill(dt1)
 
             Dim i As Integer
             For i = 0 To (dt1.Rows.Count - 1)
@@ -191,8 +191,8 @@ Public Class Slide
         Finally
 
             bdCon.Close()
-            bda_Sec1.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt1.Dispose()
 
@@ -254,10 +254,10 @@ Public Class Slide
         Dim bdCon As New System.Data.OleDb.OleDbConnection(sConn)
         bdCon.Open()
         ' Cod is an Integer, so only digits are concatenated into the SQL.
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand("Select * from Game where Codgame = " & Cod, bdCon)
-        Dim bda_eq As New OleDbDataAdapter(bdcmd1)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand("Select * from Game where Codgame = " & Cod, bdCon)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_eq.Fill(dt)
+            bdAdapter.Fill(dt)
             If dt.Rows.Count > 0 Then
 
                 CodGame.Text = NullToEmpty(dt.Rows(0)("Codgame"))
@@ -323,8 +323,8 @@ Public Class Slide
             MsgBox(ex.Message, vbCritical, "Ralvoro")
         Finally
             bdCon.Close()
-            bda_eq.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt.Dispose()
         End Try
@@ -369,13 +369,13 @@ Public Class Slide
         ' The highest code below the current one comes first.
         SQL &= " order by Codgame desc "
 
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
         For Each Parametro As Object In Parametros
-            bdcmd1.Parameters.AddWithValue("?", Parametro)
+            bdCmd.Parameters.AddWithValue("?", Parametro)
         Next
-        Dim bda_eq As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_eq.Fill(dt)
+            bdAdapter.Fill(dt)
             If dt.Rows.Count > 0 Then
                 PesquisaRegistro(NullToEmpty(dt.Rows(0)("Codgame")))
 
@@ -386,8 +386,8 @@ Public Class Slide
             MsgBox(ex.Message, vbCritical, "Ralvoro")
         Finally
             bdCon.Close()
-            bda_eq.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt.Dispose()
         End Try
@@ -413,13 +413,13 @@ Public Class Slide
         End If
         SQL &= " order by Codgame  "
 
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
         For Each Parametro As Object In Parametros
-            bdcmd1.Parameters.AddWithValue("?", Parametro)
+            bdCmd.Parameters.AddWithValue("?", Parametro)
         Next
-        Dim bda_eq As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_eq.Fill(dt)
+            bdAdapter.Fill(dt)
             If dt.Rows.Count > 0 Then
                 PesquisaRegistro(NullToEmpty(dt.Rows(0)("Codgame")))
 
@@ -430,8 +430,8 @@ Public Class Slide
             MsgBox(ex.Message, vbCritical, "Ralvoro")
         Finally
             bdCon.Close()
-            bda_eq.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt.Dispose()
         End Try
@@ -458,13 +458,13 @@ Public Class Slide
 
         SQL &= " order by Codgame desc "
 
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
         For Each Parametro As Object In Parametros
-            bdcmd1.Parameters.AddWithValue("?", Parametro)
+            bdCmd.Parameters.AddWithValue("?", Parametro)
         Next
-        Dim bda_eq As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_eq.Fill(dt)
+            bdAdapter.Fill(dt)
             If dt.Rows.Count > 0 Then
                 PesquisaRegistro(NullToEmpty(dt.Rows(0)("Codgame")))
 
@@ -475,8 +475,8 @@ Public Class Slide
             MsgBox(ex.Message, vbCritical, "Ralvoro")
         Finally
             bdCon.Close()
-            bda_eq.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt.Dispose()
         End Try
@@ -501,13 +501,13 @@ Public Class Slide
         End If
         SQL &= " order by Codgame  "
 
-        Dim bdcmd1 As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
+        Dim bdCmd As New System.Data.OleDb.OleDbCommand(SQL, bdCon)
         For Each Parametro As Object In Parametros
-            bdcmd1.Parameters.AddWithValue("?", Parametro)
+            bdCmd.Parameters.AddWithValue("?", Parametro)
         Next
-        Dim bda_eq As New OleDbDataAdapter(bdcmd1)
+        Dim bdAdapter As New OleDbDataAdapter(bdCmd)
         Try
-            bda_eq.Fill(dt)
+            bdAdapter.Fill(dt)
             If dt.Rows.Count > 0 Then
                 PesquisaRegistro(NullToEmpty(dt.Rows(0)("Codgame")))
 
@@ -518,8 +518,8 @@ Public Class Slide
             MsgBox(ex.Message, vbCritical, "Ralvoro")
         Finally
             bdCon.Close()
-            bda_eq.Dispose()
-            bdcmd1.Dispose()
+            bdAdapter.Dispose()
+            bdCmd.Dispose()
             bdCon.Dispose()
             dt.Dispose()
         End Try
