@@ -1,7 +1,6 @@
 Imports System.Data.OleDb
 
 Partial Public Class Principal
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Adds the CodUser column when a Game table from an older database lacks it. Any failure of

@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Imports System.IO
 Imports System.Threading
 Partial Public Class Principal
-    Inherits System.Windows.Forms.Form
 
     Private Sub Principal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 

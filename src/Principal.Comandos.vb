@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 Imports System.IO
 
 Partial Public Class Principal
-    Inherits System.Windows.Forms.Form
 
     Private Sub btnExcluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExcluir.Click
 

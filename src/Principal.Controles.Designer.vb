@@ -1,5 +1,4 @@
 Partial Class Principal
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Plataforma As System.Windows.Forms.ComboBox

@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class Principal
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Returns the photo as a JPEG of a fixed box size chosen by TipoSize: 0 is 200x160, 1 is
