@@ -406,7 +406,7 @@ Partial Public Class Principal
 
     End Sub
 
-    Private Sub ImportaçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportaçãoToolStripMenuItem1.Click
+    Private Sub ImportaçãoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportaçãoToolStripMenuItem1.Click
         Import.ShowDialog()
     End Sub
 
